@@ -10,15 +10,6 @@ Partial Public Class Main
         VideoPowerSuspend = 3
         VideoPowerOff = 4
     End Enum
-    <DllImport("CoreDll")> _
-    Private Shared Function ExtEscape(ByVal hdc As IntPtr, ByVal nEscape As Int32, ByVal cbInput As Int32, ByVal lpszInData As Byte(), ByVal cbOutput As Int32, ByVal lpszOutData As IntPtr) As Int32
-    End Function
-<DllImport("CoreDll")> _
-Private Shared Function GetDC(ByVal hwnd As IntPtr) As IntPtr
-End Function
-<DllImport("coredll.dll")> _
-Public Shared Sub keybd_event(ByVal vKey As Byte, ByVal bScan As Byte, ByVal dwFlags As Int32, ByVal dwExtraInfo As Int32)
-End Sub
 
 #End Region
 
@@ -187,15 +178,6 @@ End Sub
     ''' <summary>
     ''' IME制御（2つあるよ）
     ''' </summary>
-    <DllImport("coredll")> _
-    Private Shared Function ImmGetContext(ByVal hWnd As IntPtr) As IntPtr
-    End Function
-    <DllImport("coredll")> _
-    Private Shared Function ImmReleaseContext(ByVal hWnd As IntPtr, ByVal hIMC As IntPtr) As Boolean
-    End Function
-    <DllImport("coredll")> _
-    Private Shared Function ImmSetOpenStatus(ByVal himc As IntPtr, ByVal fOpen As Integer) As Integer
-    End Function
 
     Private Sub changeImeModeNum()
         Dim hIMC As IntPtr = ImmGetContext(Me.Handle)
