@@ -384,7 +384,7 @@ Partial Public Class Main
         OpenDialog = False
         Me.VideoTimerCount = 0
         If VideoOffTime > 0 Then
-            Timer2.Enabled = True
+            StartVideoTimer()
         End If
 
         ' Any change of run settings leaves auto counting stopped until it is started again.

@@ -159,7 +159,7 @@ Module SetConfig
         Main.StartMinus(j) = StartMinusN(N, j)
         j = 5
         Main.KeyLabel(j) = KeyLabelN(N, j)
-        Main.LabelE.BackColor = LabelFcolor(N)
+        Main.LabelF.BackColor = LabelFcolor(N)
         Main.NoCountEnable(j) = NoCountEnableN(N, j)
         Main.StartMinus(j) = StartMinusN(N, j)
 
