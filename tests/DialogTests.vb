@@ -5,6 +5,94 @@
 Public Class DialogTests
 
     <Fact>
+    Public Sub StartSettingsAreEditedWithKeysAndKeypadAndCommittedByStart()
+        Run(Sub()
+                Fresh()
+                Dim m = Forms.Main
+                WhenShown(Function(f) TypeOf f Is DialogForm,
+                    Sub(f)
+                        Dim d = DirectCast(f, DialogForm)
+                        Press(d, Keys.Left, Keys.Left, Keys.Up)
+                        Assert.Equal("2", d.PAGE_LabelD.Text)
+                        Press(d, Keys.Right)
+                        TypeKeys(d, "12")
+                        Press(d, Keys.Right)
+                        d.KT.PerformClick()
+                        d.K1.PerformClick()
+                        d.K2.PerformClick()
+                        d.K0.PerformClick()
+                        d.KT.PerformClick()
+                        Assert.Equal("120", d.START_COUNT.Text)
+                        Press(d, Keys.Right, Keys.Up, Keys.Up, Keys.Up, Keys.Up, Keys.Up)
+                        Press(d, Keys.Right, Keys.Right, Keys.Down)
+                        Assert.Equal("MACHINE B", d.Label1.Text)
+                        Assert.Equal(0, m.START(1))
+                        d.MenuItem2.PerformClick()
+                    End Sub)
+                m.MenuItem3.PerformClick()
+
+                Assert.Equal(1, m.PAGE)
+                Assert.Equal(120, m.START(1))
+                Assert.Equal(5, m.NO_COUNT(1))
+                Assert.Equal(125, m.TOTAL(1))
+                Assert.Equal(12, m.DAI(1))
+                Assert.Equal(1, m.SelectData(1))
+                Assert.Equal("MACHINE B", m.LabelTITLE.Text)
+                Assert.Equal("2", m.PAGE_Label.Text)
+                Assert.Equal("125", m.TOTAL_COUNT.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsOnlyTheWorkingCopiesUntilStartCommitsThem()
+        Run(Sub()
+                Fresh()
+                Dim m = Forms.Main
+                m.START(0) = 50
+                m.DAI(0) = 3
+                m.COUNT(0, 0) = 7
+                WhenShown(Function(f) TypeOf f Is DialogForm,
+                    Sub(f)
+                        Dim d = DirectCast(f, DialogForm)
+                        Press(d, Keys.Right, Keys.Right)
+                        WhenShown(AddressOf IsMessageBox, Sub(box) Answer(box, DialogResult.OK))
+                        Press(d, Keys.Enter)
+                        Assert.Equal("0", d.START_COUNT.Text)
+                        Assert.Equal("0", d.DAI_NIMBER.Text)
+                        Assert.Equal(50, m.START(0))
+                        Assert.Equal(7, m.COUNT(0, 0))
+                        d.MenuItem2.PerformClick()
+                    End Sub)
+                m.MenuItem3.PerformClick()
+
+                Assert.Equal(0, m.START(0))
+                Assert.Equal(0, m.DAI(0))
+                Assert.Equal(0, m.COUNT(0, 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PageFieldWrapsBetweenPagesOneAndTen()
+        Run(Sub()
+                Fresh()
+                Dim d = Forms.DialogForm
+                d.Show()
+                Try
+                    Press(d, Keys.Left, Keys.Left, Keys.Down)
+                    Assert.Equal("10", d.PAGE_LabelD.Text)
+                    Press(d, Keys.Up)
+                    Assert.Equal("1", d.PAGE_LabelD.Text)
+                    ' On page 2 (index 1) the digit 2 gives 12, past the last page.
+                    Press(d, Keys.Up)
+                    TypeKeys(d, "2")
+                    Assert.Equal("1", d.PAGE_LabelD.Text)
+                Finally
+                    d.Close()
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AutoCountAndBacklightFollowTheTimerDialog()
         Run(Sub()
                 Fresh()
@@ -66,6 +154,64 @@ Public Class DialogTests
                 Press(m, Keys.Enter)
                 Assert.False(m.Timer1.Enabled)
                 Assert.True(m.Timer2.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProbabilityTableMovesBetweenMachinesAndShowsBonusOnlyWhereThereIsOne()
+        Run(Sub()
+                Fresh()
+                WhenShown(Function(f) TypeOf f Is ModeView,
+                    Sub(f)
+                        Dim v = DirectCast(f, ModeView)
+                        Assert.Equal("MACHINE A", v.title.Text)
+                        Assert.Equal("BONUS", v.Lab10.Text)
+                        Assert.Equal("170", v.Lab11.Text)
+                        Assert.Equal("127.5", v.Lab16.Text)
+                        Assert.Equal("", v.updown.Text)
+                        Press(v, Keys.Down)
+                        Assert.Equal("【通常時】", v.mode.Text)
+
+                        Press(v, Keys.Right)
+                        Assert.Equal("MACHINE B", v.title.Text)
+                        Assert.Equal("↓", v.updown.Text)
+                        Press(v, Keys.Down)
+                        Assert.Equal("【BB中】", v.mode.Text)
+                        Assert.Equal("小役A", v.Lab10.Text)
+                        Assert.Equal("4.1", v.Lab11.Text)
+                        Assert.Equal("", v.Lab50.Text)
+                        Press(v, Keys.Up)
+                        Assert.Equal("【通常時】", v.mode.Text)
+
+                        Press(v, Keys.Left)
+                        Assert.Equal("MACHINE N", v.title.Text)
+                        Press(v, Keys.Right)
+                        Assert.Equal("MACHINE B", v.title.Text)
+                        v.MenuItem1.PerformClick()
+                    End Sub)
+                Forms.Main.MenuItem8.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MachinePerPageIsSetWithEnterArrowsEnterAndMainUsesIt()
+        Run(Sub()
+                Fresh()
+                Dim m = Forms.Main
+                WhenShown(Function(f) TypeOf f Is DialogData,
+                    Sub(f)
+                        Dim d = DirectCast(f, DialogData)
+                        Assert.Equal(Color.Red, d.Label1.BackColor)
+                        Press(d, Keys.Down, Keys.Enter, Keys.Right, Keys.Down, Keys.Enter)
+                        Assert.Equal("MACHINE I", d.Label2.Text)
+                        Press(d, Keys.Up, Keys.Enter, Keys.Down, Keys.Enter)
+                        d.MenuItem1.PerformClick()
+                    End Sub)
+                m.MenuItem7.PerformClick()
+
+                Assert.Equal(1, m.SelectData(0))
+                Assert.Equal(8, m.SelectData(1))
+                Assert.Equal("MACHINE B", m.LabelTITLE.Text)
             End Sub)
     End Sub
 End Class

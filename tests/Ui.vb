@@ -154,6 +154,13 @@ Module Ui
         poll.Start()
     End Sub
 
+    ''' <summary>
+    ''' A row of estimate lamps as text: * lit (Lime), . dark.
+    ''' </summary>
+    Function Lit(ByVal ParamArray lamps() As Label) As String
+        Return String.Concat(lamps.Select(Function(l) If(l.BackColor = Color.Lime, "*", ".")))
+    End Function
+
     Function IsMessageBox(ByVal f As Form) As Boolean
         Return f.GetType().Name = "MessageBoxForm"
     End Function
