@@ -443,6 +443,20 @@ DrawT:  DrawText()
     End Sub
 
     ''' <summary>
+    ''' Desktop Windows Forms hands the arrows and Enter to the focused button (focus move, click)
+    ''' before KeyDown. They go to Form1_KeyDown instead, and no KT click follows for KeyPressFlg.
+    ''' </summary>
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        Select Case keyData
+            Case Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Enter
+                OnKeyDown(New KeyEventArgs(keyData))
+                KeyPressFlg = False
+                Return True
+        End Select
+        Return MyBase.ProcessDialogKey(keyData)
+    End Function
+
+    ''' <summary>
     ''' Clears the working counts, START, NO_COUNT and the machine number, but keeps the page and
     ''' data title. CANCEL after this leaves the stored counts untouched.
     ''' </summary>

@@ -5,29 +5,30 @@
 Public Class DialogTests
 
     <Fact>
-    Public Sub StartSettingsAreEditedWithKeysAndKeypadAndCommittedByStart()
+    Public Sub StartSettingsAreEditedWithKeysAndKeypadAndCommittedByEnter()
         Run(Sub()
                 Fresh()
                 Dim m = Forms.Main
                 WhenShown(Function(f) TypeOf f Is DialogForm,
                     Sub(f)
                         Dim d = DirectCast(f, DialogForm)
-                        Press(d, Keys.Left, Keys.Left, Keys.Up)
+                        Route(d, Keys.Left, Keys.Left, Keys.Up)
                         Assert.Equal("2", d.PAGE_LabelD.Text)
-                        Press(d, Keys.Right)
+                        Route(d, Keys.Right)
                         TypeKeys(d, "12")
-                        Press(d, Keys.Right)
+                        Route(d, Keys.Right)
                         d.KT.PerformClick()
                         d.K1.PerformClick()
                         d.K2.PerformClick()
                         d.K0.PerformClick()
                         d.KT.PerformClick()
                         Assert.Equal("120", d.START_COUNT.Text)
-                        Press(d, Keys.Right, Keys.Up, Keys.Up, Keys.Up, Keys.Up, Keys.Up)
-                        Press(d, Keys.Right, Keys.Right, Keys.Down)
+                        Route(d, Keys.Right, Keys.Up, Keys.Up, Keys.Up, Keys.Up, Keys.Up)
+                        Route(d, Keys.Right, Keys.Right, Keys.Down)
                         Assert.Equal("MACHINE B", d.Label1.Text)
                         Assert.Equal(0, m.START(1))
-                        d.MenuItem2.PerformClick()
+                        Route(d, Keys.Enter)
+                        Assert.False(d.Visible)
                     End Sub)
                 m.MenuItem3.PerformClick()
 
@@ -40,6 +41,17 @@ Public Class DialogTests
                 Assert.Equal("MACHINE B", m.LabelTITLE.Text)
                 Assert.Equal("2", m.PAGE_Label.Text)
                 Assert.Equal("125", m.TOTAL_COUNT.Text)
+                Route(m, Keys.Enter)
+                Assert.Equal(126, m.TOTAL(1))
+
+                ' The Enter that closed the dialog leaves the next click on Touch its own.
+                WhenShown(Function(f) TypeOf f Is DialogForm,
+                    Sub(f)
+                        Dim d = DirectCast(f, DialogForm)
+                        d.KT.PerformClick()
+                        Assert.True(d.K5.Visible)
+                    End Sub)
+                m.MenuItem3.PerformClick()
             End Sub)
     End Sub
 
@@ -54,9 +66,9 @@ Public Class DialogTests
                 WhenShown(Function(f) TypeOf f Is DialogForm,
                     Sub(f)
                         Dim d = DirectCast(f, DialogForm)
-                        Press(d, Keys.Right, Keys.Right)
+                        Route(d, Keys.Right, Keys.Right)
                         WhenShown(AddressOf IsMessageBox, Sub(box) Answer(box, DialogResult.OK))
-                        Press(d, Keys.Enter)
+                        Route(d, Keys.Enter)
                         Assert.Equal("0", d.START_COUNT.Text)
                         Assert.Equal("0", d.DAI_NIMBER.Text)
                         Assert.Equal(50, m.START(0))

@@ -96,9 +96,9 @@ Module Ui
 
     ''' <summary>
     ''' Raises a form's or timer's own event through its protected On... method, as Windows Forms
-    ''' does for a key or a tick, so the program's handlers run.
+    ''' does for a key or a tick, so the program's handlers run (or hands a control its message).
     ''' </summary>
-    Sub Fire(ByVal target As Object, ByVal name As String, ByVal e As EventArgs)
+    Sub Fire(ByVal target As Object, ByVal name As String, ByVal e As Object)
         Dim method = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
         Try
             method.Invoke(target, New Object() {e})
@@ -114,6 +114,19 @@ Module Ui
         For Each k In keys
             Fire(f, "OnKeyDown", New KeyEventArgs(k))
             Fire(f, "OnKeyUp", New KeyEventArgs(k))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Presses each key as the message loop hands it on: WM_KEYDOWN to the focused control's
+    ''' PreProcessMessage, where Windows Forms takes the dialog keys (focus moves, button clicks),
+    ''' then, if that did not take it, to the control's own WndProc.
+    ''' </summary>
+    Sub Route(ByVal f As Form, ByVal ParamArray keys() As Keys)
+        For Each k In keys
+            Dim focused As Control = If(f.ActiveControl, f)
+            Dim msg = Message.Create(focused.Handle, &H100, New IntPtr(k), IntPtr.Zero)
+            If Not focused.PreProcessMessage(msg) Then Fire(focused, "WndProc", msg)
         Next
     End Sub
 
