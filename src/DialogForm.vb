@@ -214,6 +214,9 @@ Public Class DialogForm
                     If MsgBox("設定を初期化します", 1) = MsgBoxResult.Ok Then
                         SettingClear()
                     End If
+                    ' The closed box hands the focus back to KT, which is disabled off START, so the
+                    ' form takes it and the keys still reach it.
+                    Focus()
                     Exit Sub
                 Case Else
                     SetInit()
@@ -643,7 +646,8 @@ DrawT:  DrawText()
     End Sub
 
     ''' <summary>
-    ''' CANCEL closes without SetInit, so every edit and reset is discarded.
+    ''' CANCEL closes without SetInit, so every edit and reset is discarded. Answered Cancel, the
+    ''' form takes the focus back, as after the RESET box.
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         If MsgBox("取り消します", 1) = MsgBoxResult.Ok Then
@@ -651,6 +655,8 @@ DrawT:  DrawText()
                 Main.Timer2.Enabled = True
             End If
             Me.Close()
+        Else
+            Focus()
         End If
     End Sub
 
