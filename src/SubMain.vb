@@ -713,8 +713,10 @@ Public Class SubMain
                 LabelBONUS.ForeColor = Color.Blue
         End Select
         ' The selected length feeds the shown game count, and the label shows the bonus name
-        ' followed by that number.
+        ' followed by that number. A shorter length pulls the adjustment up so the sum stays at 0
+        ' or more, as KEY_TASK keeps it.
         BONUS_COUNT = BonusGame(BONUS_MODE)
+        If BONUS_COUNT + ADJ_COUNT < 0 Then ADJ_COUNT = -BONUS_COUNT
         LabelBONUS.Text = BonusGameName(BONUS_MODE) & BonusGame(BONUS_MODE)
         Call DrawText()
     End Sub

@@ -57,10 +57,17 @@ Public Class SubMainTests
                 Dim s = Forms.SubMain
                 s.Show()
                 Try
-                    For i = 1 To 31
+                    Press(s, Keys.Up, Keys.Up)
+                    For i = 1 To 61
                         Press(s, Keys.Down)
                     Next
                     Assert.Equal("0", s.LabelCOUNT.Text)
+                    ' Back from SP60 to the shorter ST30, the count and a merge stay at 0.
+                    Press(s, Keys.Up)
+                    Assert.Equal("ST30", s.LabelBONUS.Text)
+                    Assert.Equal("0", s.LabelCOUNT.Text)
+                    s.MenuItem2.PerformClick()
+                    Assert.Equal("0", s.LabelTOTALCOUNT.Text)
                     Press(s, Keys.Right, Keys.Down)
                     Assert.Equal(0, s.COUNT(0))
                     For i = 1 To 51
