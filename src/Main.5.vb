@@ -246,7 +246,7 @@ Partial Public Class Main
         '------------------------------------
         Try
             ' False overwrites the whole file on each save.
-            Dim writer As New IO.StreamWriter(DataFileName,  _
+            Using writer As New IO.StreamWriter(DataFileName,  _
                     False, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
             For i As Integer = 0 To 9
@@ -279,7 +279,7 @@ Partial Public Class Main
                 writer.Write(",")
                 writer.WriteLine(SelectData(i).ToString)
             Next
-            writer.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -328,10 +328,11 @@ Partial Public Class Main
                     lineText = reader.ReadLine
                     cnt += 1
                 End While
-                reader.Close()
 
             Catch ex As Exception
                 MsgBox("ファイルが読めません", , "読み込みエラー")
+            Finally
+                reader.Close()
             End Try
         Else
             MsgBox("ファイルがありません", , "読み込みエラー")
@@ -449,6 +450,7 @@ Partial Public Class Main
         inData(11) = 0
         inData(12) = 0
         ExtEscape(hdc, SETPOWERMANAGEMENT, 12, inData, 0, IntPtr.Zero)
+        ReleaseDC(IntPtr.Zero, hdc)
     End Sub
 
     Public Shared Sub VideoPowerOn()
@@ -469,6 +471,7 @@ Partial Public Class Main
         inData(11) = 0
         inData(12) = 0
         ExtEscape(hdc, SETPOWERMANAGEMENT, 12, inData, 0, IntPtr.Zero)
+        ReleaseDC(IntPtr.Zero, hdc)
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -612,6 +615,8 @@ Partial Public Class Main
         '----------------------------------------------------
         ' メニュー / ゲーム設定　（手入力・電サポ）
         '----------------------------------------------------
+        ' Keeps Timer1 from restarting the idle countdown while the bonus screen is open.
+        OpenDialog = True
         If Timer2.Enabled Then
             Timer2.Enabled = False
             SubMain.ShowDialog()
@@ -619,6 +624,7 @@ Partial Public Class Main
         Else
             SubMain.ShowDialog()
         End If
+        OpenDialog = False
 
     End Sub
 

@@ -220,6 +220,7 @@ Partial Public Class Main
               ByVal lpszOutData As IntPtr) _
               As Integer
     Private Declare Function GetDC Lib "CoreDll" (ByVal hwnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "CoreDll" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
     ''' <summary>
     ''' Each simulated press needs a later call with KEYEVENTF_KEYUP for the same key; without it
     ''' the key stays held down.

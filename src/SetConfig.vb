@@ -261,9 +261,9 @@ Module SetConfig
                     k = 6
                 End If
                 For j = 0 To k - 1
-                    ' Double.Parse uses the device's current culture for the decimal separator. An
-                    ' empty entry, as in "1,,2", throws.
-                    PROBN(N, i, j) = Double.Parse(Trim(buhin(j)))
+                    ' Ratios are written with a dot, whatever the device's culture. An empty entry,
+                    ' as in "1,,2", throws.
+                    PROBN(N, i, j) = Double.Parse(Trim(buhin(j)), Globalization.CultureInfo.InvariantCulture)
                 Next
             Case "counter", "Counter"
                 buhin = itemData.Split(",")
@@ -301,7 +301,7 @@ Module SetConfig
                     k = 6
                 End If
                 For j = 0 To k - 1
-                    PROB2N(N, i, j) = Double.Parse(Trim(buhin(j)))
+                    PROB2N(N, i, j) = Double.Parse(Trim(buhin(j)), Globalization.CultureInfo.InvariantCulture)
                 Next
             Case "counter", "Counter"
                 buhin = itemData.Split(",")

@@ -1,6 +1,6 @@
-/* Stand-in for coredll, the Windows CE system library, with the six functions the forms call.
+/* Stand-in for coredll, the Windows CE system library, with the seven functions the forms call.
  * The device it drives (input method, backlight, key events) is not here: the input-method
- * calls succeed and change nothing, keybd_event does nothing, and ExtEscape writes the video
+ * calls and ReleaseDC succeed and change nothing, keybd_event does nothing, and ExtEscape writes the video
  * power state it is sent (byte 8 of its input: 1 on, 4 off) to standard error. */
 #include <stdio.h>
 
@@ -11,6 +11,8 @@ int ImmReleaseContext(void *hWnd, void *hIMC) { return 1; }
 int ImmSetOpenStatus(void *hIMC, int fOpen) { return 1; }
 
 void *GetDC(void *hWnd) { return hWnd; }
+
+int ReleaseDC(void *hWnd, void *hDC) { return 1; }
 
 int ExtEscape(void *hdc, int nEscape, int cbInput, const unsigned char *lpszInData, int cbOutput,
               void *lpszOutData)
