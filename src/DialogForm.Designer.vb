@@ -24,7 +24,7 @@ Partial Class DialogForm
         Me.NO_COUNT = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
-        Me.DAI_NIMBER = New System.Windows.Forms.Label
+        Me.DAI_NUMBER = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label
         Me.PAGE_LabelD = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -101,16 +101,16 @@ Partial Class DialogForm
         Me.Label5.Text = "NO COUNT"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'DAI_NIMBER
+        'DAI_NUMBER
         '
-        Me.DAI_NIMBER.BackColor = System.Drawing.Color.Black
-        Me.DAI_NIMBER.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
-        Me.DAI_NIMBER.ForeColor = System.Drawing.Color.White
-        Me.DAI_NIMBER.Location = New System.Drawing.Point(118, 27)
-        Me.DAI_NIMBER.Name = "DAI_NIMBER"
-        Me.DAI_NIMBER.Size = New System.Drawing.Size(55, 25)
-        Me.DAI_NIMBER.Text = "0"
-        Me.DAI_NIMBER.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.DAI_NUMBER.BackColor = System.Drawing.Color.Black
+        Me.DAI_NUMBER.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
+        Me.DAI_NUMBER.ForeColor = System.Drawing.Color.White
+        Me.DAI_NUMBER.Location = New System.Drawing.Point(118, 27)
+        Me.DAI_NUMBER.Name = "DAI_NUMBER"
+        Me.DAI_NUMBER.Size = New System.Drawing.Size(55, 25)
+        Me.DAI_NUMBER.Text = "0"
+        Me.DAI_NUMBER.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Label9
         '
@@ -457,7 +457,7 @@ Partial Class DialogForm
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.PAGE_LabelD)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.DAI_NIMBER)
+        Me.Controls.Add(Me.DAI_NUMBER)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.NO_COUNT)
@@ -476,7 +476,7 @@ Partial Class DialogForm
     Friend WithEvents START_COUNT As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents DAI_NIMBER As System.Windows.Forms.Label
+    Friend WithEvents DAI_NUMBER As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents PAGE_LabelD As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

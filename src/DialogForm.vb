@@ -149,7 +149,7 @@ Public Class DialogForm
         DAItemp = Main.DAI(PAGEtemp)
         NO_COUNTtemp = Main.NO_COUNT(PAGEtemp)
         START_COUNT.Text = STARTtemp
-        DAI_NIMBER.Text = DAItemp
+        DAI_NUMBER.Text = DAItemp
         NO_COUNT.Text = NO_COUNTtemp
 
         DrawText()
@@ -182,7 +182,7 @@ Public Class DialogForm
 
     Public Sub DrawText()
         START_COUNT.Text = STARTtemp
-        DAI_NIMBER.Text = DAItemp
+        DAI_NUMBER.Text = DAItemp
         NO_COUNT.Text = NO_COUNTtemp
         ' Page is stored from 0 but shown from 1.
         PAGE_LabelD.Text = PAGEtemp + 1
@@ -468,7 +468,7 @@ DrawT:  DrawText()
         DAItemp = 0
         NO_COUNTtemp = 0
         START_COUNT.Text = STARTtemp
-        DAI_NIMBER.Text = DAItemp
+        DAI_NUMBER.Text = DAItemp
         NO_COUNT.Text = NO_COUNTtemp
 
         COUNTtemp(0) = 0
@@ -546,7 +546,7 @@ DrawT:  DrawText()
             Case 4
                 PAGE_LabelD.BackColor = Color.Black
             Case 5
-                DAI_NIMBER.BackColor = Color.Black
+                DAI_NUMBER.BackColor = Color.Black
             Case Else
         End Select
     End Sub
@@ -579,7 +579,7 @@ DrawT:  DrawText()
                 Panel1.Visible = False
                 KT.Enabled = False
             Case 5
-                DAI_NIMBER.BackColor = Color.Red
+                DAI_NUMBER.BackColor = Color.Red
                 Panel1.Visible = False
                 KT.Enabled = False
             Case Else

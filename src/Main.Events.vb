@@ -60,7 +60,7 @@ Partial Public Class Main
         LabelF.Text = KeyLabel(5) & CountStep(7)
 
         'GAME / STOP モード
-        PrejdugeMode()
+        PrejudgeMode()
 
         ' AUTO / MANU モード
         If autoflg And autoRun Then
@@ -96,7 +96,7 @@ Partial Public Class Main
 
     Private Sub Main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         KeyClickState = True
-        ' Keys.MButton is key code 4, the code DammyClick sends, so that event neither wakes the
+        ' Keys.MButton is key code 4, the code DummyClick sends, so that event neither wakes the
         ' screen nor resets the idle count.
         If e.KeyCode <> Keys.MButton Then
             ' While the screen is off, the first arrow or Enter press only turns it back on and is
@@ -212,7 +212,7 @@ Partial Public Class Main
         '----------------------------------------------------
         ' オートラン処理
         '----------------------------------------------------
-        Call DammyClick()
+        Call DummyClick()
 
         ' オートラン実行中？
         If autoRun Then
@@ -554,7 +554,7 @@ Partial Public Class Main
     ''' Sends a synthetic key event with virtual key 4 on every Timer1 tick, whether or not auto-run
     ''' is active.
     ''' </summary>
-    Public Sub DammyClick()
+    Public Sub DummyClick()
         keybd_event(&H4, 0, &H4, 0)
     End Sub
 

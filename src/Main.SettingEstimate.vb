@@ -9,7 +9,7 @@ Partial Public Class Main
     ''' six lamps. Each score is a step index plus a fraction below 1, so with finite values it
     ''' stays within [0, 6] and its floor always matches one of the Select Case branches below.
     ''' </summary>
-    Public Sub PrejdugeMode()
+    Public Sub PrejudgeMode()
         ' ln walks the characteristics and rd walks the steps.
         Dim ln, rd As Integer
         ' Holds the fraction of the way from one step to the next, always at least 0 and below 1.

@@ -13,7 +13,7 @@ Public Class SubMain
     End Sub
 
     ''' <summary>
-    ''' One row per rated item. PrejdugeMode reads columns 0 to 5.
+    ''' One row per rated item. PrejudgeMode reads columns 0 to 5.
     ''' </summary>
     Public PROB2(4, 6) As Double '確率テーブル
     Public ItemName(4) As String '種類
@@ -285,7 +285,7 @@ Public Class SubMain
     ''' first column J (0 to 5) whose PROB2 value is at least MixRate wins, and 6 is kept when none
     ''' is. A MixRate of 0 (no hits yet) gives 0.
     ''' </summary>
-    Public Sub PrejdugeMode()
+    Public Sub PrejudgeMode()
         Dim I As Integer, J As Integer
         Dim X As Double
         Dim WK As Double
@@ -529,7 +529,7 @@ Public Class SubMain
     End Sub
 
     Public Sub DrawText() 'コンテンツ描画
-        ' Rates are recalculated before drawing. PrejdugeMode runs last because it reads MixRate.
+        ' Rates are recalculated before drawing. PrejudgeMode runs last because it reads MixRate.
         Call CalcRate()
 
         LabelCOUNT.Text = BONUS_COUNT + ADJ_COUNT
@@ -573,7 +573,7 @@ Public Class SubMain
 
         K1.Text = ADJ_COUNT
 
-        Call PrejdugeMode() '予測モード
+        Call PrejudgeMode() '予測モード
     End Sub
 
     Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp

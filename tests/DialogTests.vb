@@ -72,7 +72,7 @@ Public Class DialogTests
                         ' Once the box has closed, the dialog holds the keyboard focus again, not the disabled KT.
                         Assert.True(d.ContainsFocus)
                         Assert.Equal("0", d.START_COUNT.Text)
-                        Assert.Equal("0", d.DAI_NIMBER.Text)
+                        Assert.Equal("0", d.DAI_NUMBER.Text)
                         Assert.Equal(50, m.START(0))
                         Assert.Equal(7, m.COUNT(0, 0))
                         WhenShown(AddressOf IsMessageBox, Sub(box) Answer(box, DialogResult.Cancel))
