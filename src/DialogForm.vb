@@ -386,7 +386,7 @@ DrawT:  DrawText()
         KEY_TASK(16)
     End Sub
 
-    Private Sub Main_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub DialogForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Dim KEY As String
 
         '############数字キー###########
@@ -405,7 +405,7 @@ DrawT:  DrawText()
     ''' Arrow keys 38, 37, 40 and 39 become task codes 12 (up), 13 (left), 14 (down) and 15 (right).
     ''' The IME is closed again on each key.
     ''' </summary>
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub DialogForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         changeImeModeNum()
 
         '##########特殊キー###########
@@ -447,7 +447,8 @@ DrawT:  DrawText()
 
     ''' <summary>
     ''' Desktop Windows Forms hands the arrows and Enter to the focused button (focus move, click)
-    ''' before KeyDown. They go to Form1_KeyDown instead, and no KT click follows for KeyPressFlg.
+    ''' before KeyDown. They go to DialogForm_KeyDown instead, and no KT click follows for
+    ''' KeyPressFlg.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
@@ -677,7 +678,7 @@ DrawT:  DrawText()
     ''' <summary>
     ''' KT toggles the on-screen keypad. Its text names what the next press will do.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KT.Click
+    Private Sub KT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KT.Click
 
         If KeyPressFlg Then
             KeyPressFlg = False

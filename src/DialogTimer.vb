@@ -104,8 +104,8 @@ Public Class DialogTimer
     End Sub
 
     ''' <summary>
-    ''' Key codes from Form1_KeyDown: 10 closes, 12 and 14 move the selected row (1 auto count, 2
-    ''' interval, 3 backlight) with wraparound, and 13 and 15 lower or raise its value.
+    ''' Key codes from DialogTimer_KeyDown: 10 closes, 12 and 14 move the selected row (1 auto
+    ''' count, 2 interval, 3 backlight) with wraparound, and 13 and 15 lower or raise its value.
     ''' </summary>
     Public Sub KEY_TASK(ByVal kb As Integer)
 
@@ -215,7 +215,7 @@ Public Class DialogTimer
         LabelTime.Text = Val(Main.interval / 1000)
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub DialogTimer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Up Then
             KEY_TASK(12)
         End If

@@ -414,7 +414,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub MenuItem7_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
+    Private Sub MenuItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         '----------------------------------------------------
         ' メニュー / 設定指数変更
         '----------------------------------------------------

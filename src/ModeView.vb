@@ -385,7 +385,7 @@ Public Class ModeView
     ''' <summary>
     ''' Arrow keys pressed on this form are translated into the key codes KEY_TASK expects.
     ''' </summary>
-    Private Sub Main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub ModeView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Up Then
             KEY_TASK(12)
         ElseIf e.KeyCode = Keys.Left Then

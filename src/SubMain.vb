@@ -105,7 +105,7 @@ Public Class SubMain
     ''' Init draws once before the totals are loaded from Main, so the form is drawn again after
     ''' loading. Only items 0 to 2 are copied.
     ''' </summary>
-    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SubMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Init()
         ALL_TOTAL = Main.B_TOTAL(Main.PAGE)
         ALL_COUNT(0) = Main.B_COUNT(Main.PAGE, 0)
@@ -576,7 +576,7 @@ Public Class SubMain
         Call PrejudgeMode() '予測モード
     End Sub
 
-    Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub SubMain_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         If KeyDownFlg = True Then
             ' 14 is the decrement code. The flag is cleared so that a release without a matching
             ' Down does nothing.
@@ -585,7 +585,7 @@ Public Class SubMain
         End If
     End Sub
 
-    Private Sub Main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown 'KEYタスク
+    Private Sub SubMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown 'KEYタスク
         KeyClickState = True
         If e.KeyCode = Keys.Up Then
             Call KEY_TASK(12)
@@ -721,7 +721,7 @@ Public Class SubMain
         Call DrawText()
     End Sub
 
-    Private Sub MenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         ' Totals go back to Main only on OK. Cancel keeps this screen open with its counts.
         If MsgBox("通常モードに戻ります", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             Call SetCount()
