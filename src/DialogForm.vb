@@ -337,7 +337,7 @@ Public Class DialogForm
                 End If
         End Select
 
-DrawT:  DrawText()
+        DrawText()
         SelectFocus()
     End Sub
 
@@ -616,16 +616,13 @@ DrawT:  DrawText()
     End Sub
 
     ''' <summary>
-    ''' Both constants are zero, so the IME is closed and keys arrive as plain characters for the
-    ''' digit handler.
+    ''' Open status 0 closes the IME, so keys arrive as plain characters for the digit handler.
     ''' </summary>
     Private Sub changeImeModeNum()
 
-        Dim handle As IntPtr = ImmGetContext(CType(Me.Handle, IntPtr))
+        Dim handle As IntPtr = ImmGetContext(Me.Handle)
         Try
-            Dim IME_CMODE_ALPHANUMERIC As Integer = &H0
-            Dim IME_SMODE_AUTOMATIC As Integer = &H0
-            ImmSetOpenStatus(handle, IME_CMODE_ALPHANUMERIC Or IME_SMODE_AUTOMATIC)
+            ImmSetOpenStatus(handle, 0)
         Finally
             ' The context is released in Finally so it is returned even if the call fails.
             ImmReleaseContext(Me.Handle, handle)
@@ -635,10 +632,8 @@ DrawT:  DrawText()
 
     Private Sub restoreImeMode()
         '---入力モードを編集する関数のコピーです---
-        Dim handle As IntPtr = ImmGetContext(CType(Me.Handle, IntPtr))
+        Dim handle As IntPtr = ImmGetContext(Me.Handle)
         Try
-            Dim IME_CMODE_ALPHANUMERIC As Integer = &H0
-            Dim IME_SMODE_AUTOMATIC As Integer = &H0
             ' A nonzero value reopens the IME when the dialog closes.
             ImmSetOpenStatus(handle, -1)
         Finally

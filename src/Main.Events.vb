@@ -182,8 +182,6 @@ Partial Public Class Main
     Private Sub changeImeModeNum()
         Dim hIMC As IntPtr = ImmGetContext(Me.Handle)
         Try
-            Dim f As Integer = 0
-            Dim s As Integer = 0
             ' Closing the IME lets key presses arrive as plain characters for KeyPress.
             ImmSetOpenStatus(hIMC, 0)
         Finally
@@ -198,8 +196,6 @@ Partial Public Class Main
     Private Sub restoreImeMode()
         Dim hIMC As IntPtr = ImmGetContext(Me.Handle)
         Try
-            Dim f As Integer = 0
-            Dim s As Integer = 0
             ' Any nonzero value reopens the IME.
             ImmSetOpenStatus(hIMC, -1)
         Finally

@@ -142,7 +142,6 @@ Public Class SubMain
     End Function
 
     Public Function GetMixRatio(ByVal MixN As Integer) As Double
-        Dim r As Double
         Dim t As Integer
         t = AddCount(MixN)
         If t = 0 Then
@@ -150,20 +149,17 @@ Public Class SubMain
         Else
             ' Games per hit, as a Double because of /. 3000 games over 7 hits gives 428.57, shown
             ' as "1/ 428.6". No hits return 0 rather than dividing by zero.
-            r = ALL_TOTAL / t
-            GetMixRatio = r
+            GetMixRatio = ALL_TOTAL / t
         End If
     End Function
 
     Public Function GetkoyakuRatio(ByVal MixN As Integer) As Double
-        Dim r As Double
         Dim t As Integer
         t = ALL_COUNT(MixN)
         If t = 0 Then
             GetkoyakuRatio = 0
         Else
-            r = ALL_TOTAL / t
-            GetkoyakuRatio = r
+            GetkoyakuRatio = ALL_TOTAL / t
         End If
     End Function
 
@@ -671,9 +667,7 @@ Public Class SubMain
         Dim hIMC As IntPtr
         hIMC = ImmGetContext(Me.Handle)
         Try
-            Dim dummy As Integer = 0
-            Dim cmode As Integer = 0
-            ImmSetOpenStatus(hIMC, dummy)
+            ImmSetOpenStatus(hIMC, 0)
         Finally
             ImmReleaseContext(Me.Handle, hIMC)
         End Try
@@ -682,8 +676,6 @@ Public Class SubMain
         Dim hIMC As IntPtr
         hIMC = ImmGetContext(Me.Handle)
         Try
-            Dim dummy As Integer = 0
-            Dim cmode As Integer = 0
             ImmSetOpenStatus(hIMC, -1)
         Finally
             ImmReleaseContext(Me.Handle, hIMC)
