@@ -211,7 +211,7 @@ Public Class DialogForm
         If kb = 10 Then
             Select Case FocusItem
                 Case 2
-                    If MsgBox("設定を初期化します", 1) = MsgBoxResult.Ok Then
+                    If MsgBox("設定を初期化します", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                         SettingClear()
                     End If
                     ' The closed box hands the focus back to KT, which is disabled off START, so the
@@ -402,29 +402,29 @@ Public Class DialogForm
     End Sub
 
     ''' <summary>
-    ''' Arrow keys 38, 37, 40 and 39 become task codes 12 (up), 13 (left), 14 (down) and 15 (right).
+    ''' Up, Left, Down and Right become task codes 12, 13, 14 and 15.
     ''' The IME is closed again on each key.
     ''' </summary>
     Private Sub DialogForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         changeImeModeNum()
 
         '##########特殊キー###########
-        If e.KeyCode = 38 Then
+        If e.KeyCode = Keys.Up Then
             '上キー
             KEY_TASK(12)
 
         End If
-        If e.KeyCode = 37 Then
+        If e.KeyCode = Keys.Left Then
             '左キー
             KEY_TASK(13)
 
         End If
-        If e.KeyCode = 40 Then
+        If e.KeyCode = Keys.Down Then
             '下キー
             KEY_TASK(14)
 
         End If
-        If e.KeyCode = 39 Then
+        If e.KeyCode = Keys.Right Then
             '右キー
             KEY_TASK(15)
 
@@ -432,15 +432,15 @@ Public Class DialogForm
 
         ' KeyPressFlg makes the next KT click return at once. That keeps the same Enter from also
         ' toggling the keypad.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             KeyPressFlg = True
             KEY_TASK(10)
         End If
 
-        If e.KeyCode = 119 Then
+        If e.KeyCode = Keys.F8 Then
             KEY_TASK(11)
         End If
-        If e.KeyCode = 120 Then
+        If e.KeyCode = Keys.F9 Then
             KEY_TASK(17)
         End If
     End Sub
@@ -646,7 +646,7 @@ Public Class DialogForm
     ''' form takes the focus back, as after the RESET box.
     ''' </summary>
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        If MsgBox("取り消します", 1) = MsgBoxResult.Ok Then
+        If MsgBox("取り消します", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             If OffTimer Then
                 Main.Timer2.Enabled = True
             End If

@@ -83,7 +83,7 @@ Partial Public Class Main
 
         '-------------
         'バージョン登録
-        Version = "  KatiKati COUNTER " & Chr(&HD) & Chr(&HA) & VersionNo
+        Version = "  KatiKati COUNTER " & ControlChars.CrLf & VersionNo
         GameInputMode = 0
 
     End Sub

@@ -438,9 +438,7 @@ Partial Public Class Main
         inData(5) = 0                  'それ以外の部分は0x00 
         inData(6) = 0
         inData(7) = 0
-        ' 4 is VideoPowerOff in the VideoPowerState enum; VideoPowerOn below writes 1 in the same
-        ' place.
-        inData(8) = 4                'ここが電源状態
+        inData(8) = VideoPowerState.VideoPowerOff 'ここが電源状態
         inData(9) = 0
         inData(10) = 0
         inData(11) = 0
@@ -461,7 +459,7 @@ Partial Public Class Main
         inData(5) = 0                  'それ以外の部分は0x00 
         inData(6) = 0
         inData(7) = 0
-        inData(8) = 1                'ここが電源状態
+        inData(8) = VideoPowerState.VideoPowerOn 'ここが電源状態
         inData(9) = 0
         inData(10) = 0
         inData(11) = 0
@@ -551,7 +549,7 @@ Partial Public Class Main
     ''' is active.
     ''' </summary>
     Public Sub DummyClick()
-        keybd_event(&H4, 0, &H4, 0)
+        keybd_event(VK_MBUTTON, 0, KEYEVENTF_SILENT, 0)
     End Sub
 
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
