@@ -65,7 +65,6 @@ Partial Public Class Main
 
         Next ln
 
-        'Set vzor bola
         LabelPSET1.Text = Format(PJMode(0), "0.#")
 
 
@@ -126,7 +125,6 @@ Partial Public Class Main
         End Select
 
 
-        'Set vzor strankovanie
         LabelPSET2.Text = Format(PJMode(1), "0.#")
 
         ' Same lamp rule as the first row, applied to PJMode(1) and the LED2 row. Each later block
@@ -184,7 +182,6 @@ Partial Public Class Main
                 LED2_6.BackColor = Color.Lime
         End Select
 
-        'Set vzor pozicia/detaily
         LabelPSET3.Text = Format(PJMode(2), "0.#")
 
 
@@ -240,7 +237,6 @@ Partial Public Class Main
                 LED3_6.BackColor = Color.Lime
         End Select
 
-        'Set vzor vlastnosti
         LabelPSET4.Text = Format(PJMode(3), "0.#")
 
 
@@ -296,7 +292,6 @@ Partial Public Class Main
                 LED4_6.BackColor = Color.Lime
         End Select
 
-        'Set vzor farba
         LabelPSET5.Text = Format(PJMode(4), "0.#")
 
 
@@ -353,7 +348,6 @@ Partial Public Class Main
         End Select
 
 
-        'Set vzor velkost
         LabelPSET6.Text = Format(PJMode(5), "0.#")
 
 
@@ -410,7 +404,6 @@ Partial Public Class Main
         End Select
 
 
-        'Set vzor variety
         LabelPSET7.Text = Format(PJMode(6), "0.#")
 
 

@@ -363,14 +363,13 @@ Module SetConfig
         End If
     End Function
 
-    Sub SetConfigData(ByVal DataFileName As String, ByVal N As Integer)
+    Sub SetConfigData(ByVal ConfigText As String, ByVal N As Integer)
         Dim bufhin() As String
         Dim bufhin2() As String
         Dim bufhin3() As String
         Dim bufstring As String
-        ' The argument is the configuration text itself, not a path. It is read line by line from
-        ' memory.
-        Dim sr As New System.IO.StringReader(DataFileName)
+        ' The configuration text is read line by line from memory.
+        Dim sr As New System.IO.StringReader(ConfigText)
         Dim sbuf As String
         Dim i As Integer
         bufstring = sr.ReadLine()
